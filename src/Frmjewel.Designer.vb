@@ -203,7 +203,6 @@ Partial Class frmjewel
         'picbg1
         '
         Me.picbg1.Cursor = System.Windows.Forms.Cursors.Arrow
-        Me.picbg1.Enabled = False
         Me.picbg1.Image = CType(resources.GetObject("picbg1.Image"), System.Drawing.Image)
         Me.picbg1.Location = New System.Drawing.Point(54, 64)
         Me.picbg1.Name = "picbg1"
@@ -272,7 +271,6 @@ Partial Class frmjewel
         'picbg0
         '
         Me.picbg0.Cursor = System.Windows.Forms.Cursors.Arrow
-        Me.picbg0.Enabled = False
         Me.picbg0.Image = CType(resources.GetObject("picbg0.Image"), System.Drawing.Image)
         Me.picbg0.Location = New System.Drawing.Point(5, 65)
         Me.picbg0.Name = "picbg0"
@@ -323,7 +321,6 @@ Partial Class frmjewel
         'picbg9
         '
         Me.picbg9.Cursor = System.Windows.Forms.Cursors.Arrow
-        Me.picbg9.Enabled = False
         Me.picbg9.Image = CType(resources.GetObject("picbg9.Image"), System.Drawing.Image)
         Me.picbg9.Location = New System.Drawing.Point(230, 164)
         Me.picbg9.Name = "picbg9"
@@ -751,6 +748,7 @@ Partial Class frmjewel
         'picYellowst
         '
         Me.picYellowst.BackColor = System.Drawing.Color.Transparent
+        Me.picYellowst.Image = CType(resources.GetObject("picYellowst.Image"), System.Drawing.Image)
         Me.picYellowst.Location = New System.Drawing.Point(610, 11)
         Me.picYellowst.Name = "picYellowst"
         Me.picYellowst.Size = New System.Drawing.Size(17, 15)
@@ -759,6 +757,7 @@ Partial Class frmjewel
         '
         'picWhitest
         '
+        Me.picWhitest.Image = CType(resources.GetObject("picWhitest.Image"), System.Drawing.Image)
         Me.picWhitest.Location = New System.Drawing.Point(588, 48)
         Me.picWhitest.Name = "picWhitest"
         Me.picWhitest.Size = New System.Drawing.Size(17, 15)
@@ -768,6 +767,7 @@ Partial Class frmjewel
         'picRedst
         '
         Me.picRedst.BackColor = System.Drawing.Color.Transparent
+        Me.picRedst.Image = CType(resources.GetObject("picRedst.Image"), System.Drawing.Image)
         Me.picRedst.Location = New System.Drawing.Point(609, 29)
         Me.picRedst.Name = "picRedst"
         Me.picRedst.Size = New System.Drawing.Size(17, 15)
@@ -785,6 +785,7 @@ Partial Class frmjewel
         'picgreenst
         '
         Me.picgreenst.BackColor = System.Drawing.Color.Transparent
+        Me.picgreenst.Image = CType(resources.GetObject("picgreenst.Image"), System.Drawing.Image)
         Me.picgreenst.Location = New System.Drawing.Point(590, 48)
         Me.picgreenst.Name = "picgreenst"
         Me.picgreenst.Size = New System.Drawing.Size(17, 15)
@@ -794,6 +795,7 @@ Partial Class frmjewel
         'picOrangest
         '
         Me.picOrangest.BackColor = System.Drawing.Color.Transparent
+        Me.picOrangest.Image = CType(resources.GetObject("picOrangest.Image"), System.Drawing.Image)
         Me.picOrangest.Location = New System.Drawing.Point(567, 29)
         Me.picOrangest.Name = "picOrangest"
         Me.picOrangest.Size = New System.Drawing.Size(17, 15)
@@ -812,6 +814,7 @@ Partial Class frmjewel
         'picBluest
         '
         Me.picBluest.BackColor = System.Drawing.Color.Transparent
+        Me.picBluest.Image = CType(resources.GetObject("picBluest.Image"), System.Drawing.Image)
         Me.picBluest.Location = New System.Drawing.Point(610, 48)
         Me.picBluest.Name = "picBluest"
         Me.picBluest.Size = New System.Drawing.Size(17, 15)
@@ -831,6 +834,7 @@ Partial Class frmjewel
         '
         Me.picPinkstill.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.picPinkstill.BackColor = System.Drawing.Color.Black
+        Me.picPinkstill.Image = CType(resources.GetObject("picPinkstill.Image"), System.Drawing.Image)
         Me.picPinkstill.Location = New System.Drawing.Point(567, 11)
         Me.picPinkstill.Name = "picPinkstill"
         Me.picPinkstill.Size = New System.Drawing.Size(17, 15)
@@ -857,6 +861,7 @@ Partial Class frmjewel
         '
         'Timer1
         '
+        Me.Timer1.Enabled = True
         Me.Timer1.Interval = 1000
         Me.Timer1.SynchronizingObject = Me
         '

@@ -76,7 +76,7 @@ Public Class frmjewel
     End Sub
 
     Private Sub picQuit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picQuit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub picQuit_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles picQuit.MouseLeave
@@ -706,9 +706,8 @@ Public Class frmjewel
 
         ' Only the ten highest entries are kept.
         For i = 0 To 9
-            ' A slot with no name fails on Trim and the whole line is skipped, so short lists
-            ' write no blank entries.
-            Me.SSC1 = Me.SSC1 & SSS(i).Trim & ":" & SSI(i) & vbCr
+            ' A slot with no name is skipped, so short lists write no blank entries.
+            If SSS(i) <> "" Then Me.SSC1 = Me.SSC1 & SSS(i).Trim & ":" & SSI(i) & vbCr
         Next i
         ' AppendText creates the file if it is missing and writes after the existing content. If
         ' the folder is missing, this and the following calls fail silently under On Error Resume

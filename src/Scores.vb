@@ -14,7 +14,7 @@ Public Class Scores
 
     Private Sub BttOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttOK.Click
         ' The timer is stopped as well, so Elapsed does not keep firing for a closed form.
-        Me.Dispose()
+        Me.Close()
         Timer1.Enabled = False
     End Sub
 
@@ -24,7 +24,7 @@ Public Class Scores
         If File.Exists("c:\temp\sat3.rs") = False Then
             Timer1.Enabled = False
             MsgBox("No Scores Available")
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
 

@@ -28,7 +28,7 @@ Public Class WriteScore
         SSC1 = Trim(sro.ReadToEnd)
         SSC = txtName.Text
         sro.Close()
-        Me.Dispose()
+        Me.Close()
         File.Delete("c:\temp\sat3.rs")
 
 
