@@ -63,7 +63,6 @@ Partial Class WriteScore
         '
         'WriteScore
         '
-        Me.AcceptButton = Me.BttOK
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(272, 80)
         Me.Controls.Add(Me.Label1)

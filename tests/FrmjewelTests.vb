@@ -16,14 +16,6 @@ Public Class FrmjewelTests
         Return f
     End Function
 
-    ''' <summary>
-    ''' Closes the board and stops its timer, which the form's Dispose leaves running.
-    ''' </summary>
-    Public Shared Sub Done(ByVal f As frmjewel)
-        f.Timer1.Enabled = False
-        f.Dispose()
-    End Sub
-
     Private Function Cell(ByVal f As frmjewel, ByVal n As Integer) As PictureBox
         Return f.Controls.Find("picbg" & n, False)(0)
     End Function

@@ -2,14 +2,18 @@ Imports System.Drawing
 
 Public Class ScoresTests
     ''' <summary>
-    ''' Counts the white pixels on row y of the list's picture box, as the screen shows them.
+    ''' Gives the colours of row y of the list's picture box, as the screen shows them.
     ''' </summary>
-    Private Function WhiteOnRow(ByVal list As Scores, ByVal y As Integer) As Integer
+    Private Function Row(ByVal list As Scores, ByVal y As Integer) As Integer()
         Dim shot As New Bitmap(list.picDig.Width, 1)
         Using g As Graphics = Graphics.FromImage(shot)
             g.CopyFromScreen(list.picDig.PointToScreen(New Point(0, y)), Point.Empty, shot.Size)
         End Using
-        Return Enumerable.Range(0, shot.Width).Count(Function(x) shot.GetPixel(x, 0).ToArgb = Color.White.ToArgb)
+        Return Enumerable.Range(0, shot.Width).Select(Function(x) shot.GetPixel(x, 0).ToArgb).ToArray
+    End Function
+
+    Private Function WhiteOnRow(ByVal list As Scores, ByVal y As Integer) As Integer
+        Return Row(list, y).Count(Function(c) c = Color.White.ToArgb)
     End Function
 
     <Fact>
@@ -20,6 +24,7 @@ Public Class ScoresTests
         board.Show()
         board.Timer1.Enabled = False
         Answering(Sub(list As Scores)
+                      WaitFor(Function() Row(list, 30).All(Function(c) c = Color.Black.ToArgb))
                       WaitFor(Function() WhiteOnRow(list, 60) > 0)
                       rows = {WhiteOnRow(list, 71), WhiteOnRow(list, 86), WhiteOnRow(list, 116)}
                       list.BttOK.PerformClick()
@@ -27,7 +32,7 @@ Public Class ScoresTests
         Assert.True(rows(0) > 0 And rows(1) > 0)
         Assert.Equal(0, rows(2))
         Assert.True(board.Enabled)
-        FrmjewelTests.Done(board)
+        Done(board)
     End Sub
 
     <Fact>

@@ -18,6 +18,14 @@ Module UI
         GetType(Control).GetMethod("On" & name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {If(e, EventArgs.Empty)})
     End Sub
 
+    ''' <summary>
+    ''' Closes a board and stops its timer, which the form's Dispose leaves running.
+    ''' </summary>
+    Sub Done(ByVal f As frmjewel)
+        f.Timer1.Enabled = False
+        f.Dispose()
+    End Sub
+
     Function Field(ByVal o As Object, ByVal name As String) As FieldInfo
         Return o.GetType.GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic)
     End Function
