@@ -254,10 +254,11 @@ Public Class frmjewel
                 If piccont.Name <> picCon.Name Then
                     i = CType(piccont.Name.Split("g").GetValue(1), Integer)
                     j = CType(picCon.Name.Split("g").GetValue(1), Integer)
-                    ' Neighbours are cells whose numbers differ by 1 or 7, so the board is read as
-                    ' rows of seven. For example, cell 10 pairs with 3, 9, 11 and 17.
+                    ' Neighbours are cells whose numbers differ by 1 in the same row or by 7, so the
+                    ' board is read as rows of seven. For example, cell 10 pairs with 3, 9, 11 and
+                    ' 17, and cell 6 does not pair with 7.
                     If j = i + 7 Or j = i - 7 Or _
-                    j = i + 1 Or j = i - 1 Then
+                    (j = i + 1 Or j = i - 1) And i \ 7 = j \ 7 Then
                         Select Case PiNo(piccont.Name.Split("g").GetValue(1))
                             Case 0                  'deepblue
                                 Scor1 = 400
@@ -320,7 +321,7 @@ Public Class frmjewel
                         Me.lblScore.Text = CType(CType(Me.lblScore.Text, Double) + Scor1, String)
                     End If
                     If j = i + 7 Or j = i - 7 Or _
-                    j = i + 1 Or j = i - 1 Then
+                    (j = i + 1 Or j = i - 1) And i \ 7 = j \ 7 Then
                         ' Each NewImg call also recolours one more cell to the same new colour, so
                         ' one match can change up to four cells.
                         Call NewImg(piccont)

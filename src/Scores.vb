@@ -18,6 +18,11 @@ Public Class Scores
         Timer1.Enabled = False
     End Sub
 
+    Private Sub Scores_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        ' However the list is closed, its timer stops, so Elapsed does not keep reading the file.
+        Timer1.Enabled = False
+    End Sub
+
     Private Sub Timer1_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles Timer1.Elapsed
         On Error Resume Next
         ' With no score file, the timer stops and the form closes before anything is drawn.
@@ -46,9 +51,11 @@ Public Class Scores
         k = 65
         ' Ten entries are drawn 15 pixels apart from y 65, so the tenth sits at y 200.
         For a = 0 To 9
-            dig.DrawString(CInt(a + 1) & "." & AA.Split(vbCrLf).GetValue(a), Me.Font, Brushes.White, 70, k)
+            ' Windows line endings become the vbCr that WriteScores writes, so each entry is one line.
+            dig.DrawString(CInt(a + 1) & "." & AA.Replace(vbCrLf, vbCr).Split(vbCr).GetValue(a), Me.Font, Brushes.White, 70, k)
             k = k + 15
         Next a
+        dig.Dispose()
 
     End Sub
 End Class

@@ -24,8 +24,9 @@ Public Class WriteScore
         Dim sro As StreamReader
         sro = File.OpenText("c:\temp\sat3.rs")
         ' The caller reads SSC and SSC1 after the dialog closes. The score file is deleted once
-        ' its text is held in SSC1.
-        SSC1 = Trim(sro.ReadToEnd)
+        ' its text is held in SSC1, with Windows line endings turned into the vbCr that
+        ' WriteScores splits on.
+        SSC1 = Trim(sro.ReadToEnd.Replace(vbCrLf, vbCr))
         SSC = txtName.Text
         sro.Close()
         Me.Close()

@@ -77,6 +77,8 @@ Public Class FrmjewelTests
         Assert.Equal(0, Pair(f, 10, 10, 3))
         Assert.Equal(150, Pair(f, 10, 17, 3))
         Assert.Equal(150, Pair(f, 10, 3, 3))
+        Assert.Equal(0, Pair(f, 6, 7, 3))
+        Assert.True(Colours(f)(6) = 3 And Colours(f)(7) = 3)
         Done(f)
     End Sub
 

@@ -16,28 +16,35 @@ Public Class ScoresTests
         Return Row(list, y).Count(Function(c) c = Color.White.ToArgb)
     End Function
 
+    ''' <summary>
+    ''' The file as the board writes it, and with Windows line endings: each entry is drawn whole
+    ''' on its own line.
+    ''' </summary>
     <Fact>
     Public Sub BoardOpensTheListThatDrawsEachEntryUntilOK()
-        File.WriteAllText(ScoreFile, "bob:500" & vbCr & "ann:300" & vbCr)
-        Dim board As New frmjewel
-        Dim rows As Integer() = Nothing
-        board.Show()
-        board.Timer1.Enabled = False
-        Answering(Sub(list As Scores)
-                      WaitFor(Function() Row(list, 30).All(Function(c) c = Color.Black.ToArgb))
-                      WaitFor(Function() WhiteOnRow(list, 60) > 0)
-                      rows = {WhiteOnRow(list, 71), WhiteOnRow(list, 86), WhiteOnRow(list, 116)}
-                      list.BttOK.PerformClick()
-                  End Sub, AddressOf board.BttScores.PerformClick)
-        Assert.True(rows(0) > 0 And rows(1) > 0)
-        Assert.Equal(0, rows(2))
-        Assert.True(board.Enabled)
-        Done(board)
+        For Each line As String In {vbCr, vbCrLf}
+            File.WriteAllText(ScoreFile, "bob:500" & line & "ann:300" & line)
+            Dim board As New frmjewel
+            Dim rows As Integer() = Nothing
+            board.Show()
+            board.Timer1.Enabled = False
+            Answering(Sub(list As Scores)
+                          WaitFor(Function() Row(list, 30).All(Function(c) c = Color.Black.ToArgb))
+                          WaitFor(Function() WhiteOnRow(list, 60) > 0)
+                          rows = {WhiteOnRow(list, 71), WhiteOnRow(list, 86), WhiteOnRow(list, 116)}
+                          list.BttOK.PerformClick()
+                      End Sub, AddressOf board.BttScores.PerformClick)
+            Assert.True(rows(0) > 0 And rows(1) > 0)
+            Assert.Equal(0, rows(2))
+            Assert.True(board.Enabled)
+            Done(board)
+        Next
     End Sub
 
     <Fact>
     Public Sub BlankNameKeepsTheDialogOpenAndANameTakesTheScores()
-        File.WriteAllText(ScoreFile, "bob:500" & vbCr)
+        ' Windows line endings are handed on as the vbCr that WriteScores splits on.
+        File.WriteAllText(ScoreFile, "bob:500" & vbCrLf)
         Dim w As New WriteScore
         w.Show()
         w.txtName.Text = "   "
