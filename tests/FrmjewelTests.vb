@@ -1,5 +1,3 @@
-Imports System.Drawing
-
 Public Class FrmjewelTests
     ''' <summary>
     ''' The colours of the codes 0 to 6, as AppRot names them.

@@ -1,5 +1,3 @@
-Imports System.Drawing
-
 Public Class ScoresTests
     ''' <summary>
     ''' Gives the colours of row y of the list's picture box, as the screen shows them.
