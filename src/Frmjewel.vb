@@ -24,10 +24,10 @@ Public Class frmjewel
     ''' <summary>
     ''' Clicks made in the current pair: 0, 1, or 2 and over.
     ''' </summary>
-    Dim l1 As Integer
+    Dim pairClicks As Integer
     ''' <summary>
-    ''' This starts as a box with no name. chkpic only reads its name when l1 = 1, which means a
-    ''' cell click has already replaced it.
+    ''' This starts as a box with no name. chkpic only reads its name when pairClicks = 1, which
+    ''' means a cell click has already replaced it.
     ''' </summary>
     Dim picCon As New PictureBox
     ''' <summary>
@@ -228,11 +228,11 @@ Public Class frmjewel
         Dim Scor1 As Integer
 
 
-        ' l1 counts the clicks already made in the current pair. On the third click the old pair
-        ' is finished, so all cells are repainted still and the colour flags are cleared before
-        ' this click starts a new pair.
-        If l1 >= 2 Then
-            l1 = 0
+        ' pairClicks counts the clicks already made in the current pair. On the third click the old
+        ' pair is finished, so all cells are repainted still and the colour flags are cleared
+        ' before this click starts a new pair.
+        If pairClicks >= 2 Then
+            pairClicks = 0
             For Each c In Me.Controls
                 If TypeOf c Is PictureBox And InStr(c.Name, "Picbg", CompareMethod.Text) Then
                     p = CType(c, PictureBox)
@@ -247,9 +247,9 @@ Public Class frmjewel
 
 
         ' Only the second click of a pair is scored. picCon still holds the first click here
-        ' because every click handler updates picCon and l1 after calling chkpic, so that order
-        ' must stay.
-        If l1 = 1 Then
+        ' because every click handler updates picCon and pairClicks after calling chkpic, so that
+        ' order must stay.
+        If pairClicks = 1 Then
             If PiNo(piccont.Name.Split("g").GetValue(1)) = PiNo(picCon.Name.Split("g").GetValue(1)) Then
                 If piccont.Name <> picCon.Name Then
                     i = CType(piccont.Name.Split("g").GetValue(1), Integer)
@@ -341,12 +341,12 @@ Public Class frmjewel
 
     ''' <summary>
     ''' The order is check first, then flag, count and remember. chkpic needs to see the previous
-    ''' click in picCon and l1. The other 41 handlers follow the same pattern.
+    ''' click in picCon and pairClicks. The other 41 handlers follow the same pattern.
     ''' </summary>
     Private Sub picbg0_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg0.Click
         Call chkpic(picbg0)
         Call pic(picbg0)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
         picCon = picbg0
     End Sub
 
@@ -354,14 +354,14 @@ Public Class frmjewel
     Private Sub picbg1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg1.Click
         Call chkpic(picbg1)
         Call pic(picbg1)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
         picCon = picbg1
     End Sub
 
     Private Sub picbg2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg2.Click
         Call chkpic(picbg2)
         Call pic(picbg2)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
         picCon = picbg2
     End Sub
 
@@ -369,55 +369,55 @@ Public Class frmjewel
         Call chkpic(picbg3)
         Call pic(picbg3)
         picCon = picbg3
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
     End Sub
 
     Private Sub picbg4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg4.Click
         Call chkpic(picbg4)
         Call pic(picbg4)
         picCon = picbg4
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
     End Sub
 
     Private Sub picbg5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg5.Click
         Call chkpic(picbg5)
         Call pic(picbg5)
         picCon = picbg5
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
     End Sub
 
     Private Sub picbg6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg6.Click
         Call chkpic(picbg6)
         Call pic(picbg6)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
         picCon = picbg6
     End Sub
 
     Private Sub picbg7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg7.Click
         Call chkpic(picbg7)
         Call pic(picbg7)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
         picCon = picbg7
     End Sub
 
     Private Sub picbg8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg8.Click
         Call chkpic(picbg8)
         Call pic(picbg8)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
         picCon = picbg8
     End Sub
 
     Private Sub picbg9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg9.Click
         Call chkpic(picbg9)
         Call pic(picbg9)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
         picCon = picbg9
     End Sub
 
     Private Sub picbg10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg10.Click
         Call chkpic(picbg10)
         Call pic(picbg10)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = picbg10
     End Sub
@@ -425,7 +425,7 @@ Public Class frmjewel
     Private Sub picbg11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg11.Click
         Call chkpic(picbg11)
         Call pic(picbg11)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = picbg11
     End Sub
@@ -433,7 +433,7 @@ Public Class frmjewel
     Private Sub picbg12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg12.Click
         Call chkpic(picbg12)
         Call pic(picbg12)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = picbg12
     End Sub
@@ -441,7 +441,7 @@ Public Class frmjewel
     Private Sub picbg13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg13.Click
         Call chkpic(picbg13)
         Call pic(picbg13)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = picbg13
     End Sub
@@ -449,7 +449,7 @@ Public Class frmjewel
     Private Sub picbg14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg14.Click
         Call chkpic(picbg14)
         Call pic(picbg14)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = picbg14
     End Sub
@@ -457,7 +457,7 @@ Public Class frmjewel
     Private Sub picbg15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg15.Click
         Call chkpic(picbg15)
         Call pic(picbg15)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = picbg15
     End Sub
@@ -465,7 +465,7 @@ Public Class frmjewel
     Private Sub picbg16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg16.Click
         Call chkpic(picbg16)
         Call pic(picbg16)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = picbg16
     End Sub
@@ -473,7 +473,7 @@ Public Class frmjewel
     Private Sub picbg17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg17.Click
         Call chkpic(picbg17)
         Call pic(picbg17)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = picbg17
     End Sub
@@ -481,7 +481,7 @@ Public Class frmjewel
     Private Sub picbg18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg18.Click
         Call chkpic(picbg18)
         Call pic(picbg18)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = picbg18
     End Sub
@@ -489,7 +489,7 @@ Public Class frmjewel
     Private Sub PicBg19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg19.Click
         Call chkpic(picbg19)
         Call pic(picbg19)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = picbg19
     End Sub
@@ -497,7 +497,7 @@ Public Class frmjewel
     Private Sub PicBg20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picbg20.Click
         Call chkpic(picbg20)
         Call pic(picbg20)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = picbg20
     End Sub
@@ -505,7 +505,7 @@ Public Class frmjewel
     Private Sub PicBg21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg21.Click
         Call chkpic(PicBg21)
         Call pic(PicBg21)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg21
 
@@ -514,7 +514,7 @@ Public Class frmjewel
     Private Sub PicBg22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg22.Click
         Call chkpic(PicBg22)
         Call pic(PicBg22)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg22
     End Sub
@@ -522,7 +522,7 @@ Public Class frmjewel
     Private Sub PicBg23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg23.Click
         Call chkpic(PicBg23)
         Call pic(PicBg23)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg23
     End Sub
@@ -530,7 +530,7 @@ Public Class frmjewel
     Private Sub PicBg24_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg24.Click
         Call chkpic(PicBg24)
         Call pic(PicBg24)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg24
     End Sub
@@ -538,7 +538,7 @@ Public Class frmjewel
     Private Sub PicBg25_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg25.Click
         Call chkpic(PicBg25)
         Call pic(PicBg25)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg25
     End Sub
@@ -546,7 +546,7 @@ Public Class frmjewel
     Private Sub PicBg26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg26.Click
         Call chkpic(PicBg26)
         Call pic(PicBg26)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg26
     End Sub
@@ -554,7 +554,7 @@ Public Class frmjewel
     Private Sub PicBg27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg27.Click
         Call chkpic(PicBg27)
         Call pic(PicBg27)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg27
     End Sub
@@ -562,7 +562,7 @@ Public Class frmjewel
     Private Sub PicBg28_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg28.Click
         Call chkpic(PicBg28)
         Call pic(PicBg28)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg28
     End Sub
@@ -570,7 +570,7 @@ Public Class frmjewel
     Private Sub PicBg29_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg29.Click
         Call chkpic(PicBg29)
         Call pic(PicBg29)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg29
     End Sub
@@ -578,7 +578,7 @@ Public Class frmjewel
     Private Sub PicBg30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg30.Click
         Call chkpic(PicBg30)
         Call pic(PicBg30)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg30
     End Sub
@@ -586,7 +586,7 @@ Public Class frmjewel
     Private Sub PicBg31_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg31.Click
         Call chkpic(PicBg31)
         Call pic(PicBg31)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg31
     End Sub
@@ -594,7 +594,7 @@ Public Class frmjewel
     Private Sub PicBg32_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg32.Click
         Call chkpic(PicBg32)
         Call pic(PicBg32)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg32
     End Sub
@@ -602,7 +602,7 @@ Public Class frmjewel
     Private Sub PicBg33_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg33.Click
         Call chkpic(PicBg33)
         Call pic(PicBg33)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg33
     End Sub
@@ -610,7 +610,7 @@ Public Class frmjewel
     Private Sub PicBg34_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg34.Click
         Call chkpic(PicBg34)
         Call pic(PicBg34)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg34
     End Sub
@@ -618,7 +618,7 @@ Public Class frmjewel
     Private Sub PicBg35_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg35.Click
         Call chkpic(PicBg35)
         Call pic(PicBg35)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg35
     End Sub
@@ -626,7 +626,7 @@ Public Class frmjewel
     Private Sub PicBg36_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg36.Click
         Call chkpic(PicBg36)
         Call pic(PicBg36)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg36
     End Sub
@@ -634,7 +634,7 @@ Public Class frmjewel
     Private Sub PicBg37_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg37.Click
         Call chkpic(PicBg37)
         Call pic(PicBg37)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg37
     End Sub
@@ -642,7 +642,7 @@ Public Class frmjewel
     Private Sub PicBg38_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg38.Click
         Call chkpic(PicBg38)
         Call pic(PicBg38)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg38
     End Sub
@@ -650,7 +650,7 @@ Public Class frmjewel
     Private Sub PicBg39_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg39.Click
         Call chkpic(PicBg39)
         Call pic(PicBg39)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg39
     End Sub
@@ -658,7 +658,7 @@ Public Class frmjewel
     Private Sub PicBg40_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg40.Click
         Call chkpic(PicBg40)
         Call pic(PicBg40)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg40
     End Sub
@@ -666,7 +666,7 @@ Public Class frmjewel
     Private Sub PicBg41_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicBg41.Click
         Call chkpic(PicBg41)
         Call pic(PicBg41)
-        l1 = l1 + 1
+        pairClicks = pairClicks + 1
 
         picCon = PicBg41
     End Sub
