@@ -45,7 +45,7 @@ Public Class frmjewel
     ''' <summary>
     ''' The last cell number NewImg picked as the extra cell.
     ''' </summary>
-    Dim nn As Double
+    Dim extraCell As Double
     Dim Scor As Long
     Dim Scorw As Long
     Dim Scorg As Long
@@ -195,12 +195,12 @@ Public Class frmjewel
         PiNo(picc.Name.Split("g").GetValue(1)) = i
         picc.Image = imgStill.Images(i)
 
-        ' This picks the second cell from nn alone. For example, nn = 3 gives 5 and then 9, and nn
-        ' = 21 gives 23 and then 45. Since 45 is over 41, j becomes 21 / 10 = 2.1, which is stored
-        ' as 2.
-        j = Math.Round(nn + 2)
+        ' This picks the second cell from extraCell alone. For example, extraCell = 3 gives 5 and
+        ' then 9, and extraCell = 21 gives 23 and then 45. Since 45 is over 41, j becomes 21 / 10 =
+        ' 2.1, which is stored as 2.
+        j = Math.Round(extraCell + 2)
         j = Math.Abs(j * 2 - 1)
-        If j > 41 Then j = nn / 10
+        If j > 41 Then j = extraCell / 10
 
         ' picc is passed ByVal, so pointing it at another cell does not change the caller's
         ' reference.
@@ -208,8 +208,8 @@ Public Class frmjewel
 
         PiNo(picc.Name.Split("g").GetValue(1)) = i
         picc.Image = imgStill.Images(i)
-        ' nn keeps the last cell chosen, so the next call moves on to a different cell.
-        nn = j
+        ' extraCell keeps the last cell chosen, so the next call moves on to a different cell.
+        extraCell = j
     End Sub
 
     ''' <summary>
