@@ -46,8 +46,8 @@ Public Class frmjewel
     ''' The last cell number NewImg picked as the extra cell.
     ''' </summary>
     Dim extraCell As Double
-    Dim Scor As Long
     Dim Scorw As Long
+    Dim Scorw1 As Long
     Dim Scorg As Long
     Dim Scorg1 As Long
     Dim Scoreb As Long
@@ -88,8 +88,8 @@ Public Class frmjewel
         ' Load reshuffles the board, restarts Tt and sets the score label to 0. The bonus counters
         ' and badges below are not touched by Load, so they are reset here.
         frmjewel_Load(sender, e)
-        Scor = 0
         Scorw = 0
+        Scorw1 = 0
         Scorg = 0
         Scorg1 = 0
         Scoreb = 0
@@ -287,13 +287,13 @@ Public Class frmjewel
                                 ' The bonus is added after Scor1 is taken, so the fifth white
                                 ' still scores 500. Whites 6 to 10 then score 1000. Yellow and
                                 ' pink follow the same pattern with their own steps.
-                                Scor1 = 500 + Scor 'white
-                                Scorw = Scorw + 1
-                                If Scorw = 5 Then
-                                    Scorw = 0
-                                    Scor = Scor + 500
+                                Scor1 = 500 + Scorw 'white
+                                Scorw1 = Scorw1 + 1
+                                If Scorw1 = 5 Then
+                                    Scorw1 = 0
+                                    Scorw = Scorw + 500
                                     Me.PicSt1.Image = imgStars.Images.Item(3)
-                                    MsgBox("You Got Red Diamond. " & CType(Scor, String) & " Additional marks for every White u do?")
+                                    MsgBox("You Got Red Diamond. " & CType(Scorw, String) & " Additional marks for every White u do?")
                                 End If
                             Case 5
                                 Scor1 = 300 + ScorY 'yellow
