@@ -272,7 +272,7 @@ Public Class frmjewel
                                     Scorg1 = 0
                                     Scorg = Scorg + 10
                                     Me.Picst2.Image = imgStars.Images.Item(4)
-                                    MsgBox("You Got Iron Chain. " & CType(Scorg, String) & " negative marks for every green u do?")
+                                    MsgBox("You Got Iron Chain. " & Scorg & " negative marks for every green u do?")
                                     ' This is only tested on every fifth green, with the value
                                     ' from before the penalty grows. The 30th green gives 0 and
                                     ' sets gameEnd to 5, which the timer treats as game over.
@@ -293,7 +293,7 @@ Public Class frmjewel
                                     Scorw1 = 0
                                     Scorw = Scorw + 500
                                     Me.PicSt1.Image = imgStars.Images.Item(3)
-                                    MsgBox("You Got Red Diamond. " & CType(Scorw, String) & " Additional marks for every White u do?")
+                                    MsgBox("You Got Red Diamond. " & Scorw & " Additional marks for every White u do?")
                                 End If
                             Case 5
                                 Scor1 = 300 + ScorY 'yellow
@@ -302,7 +302,7 @@ Public Class frmjewel
                                     ScorY1 = 0
                                     ScorY = ScorY + 300
                                     Me.picSt4.Image = imgStars.Images.Item(1)
-                                    MsgBox("You Got Green Throne. " & CType(ScorY, String) & " Additional marks for every Yellow u do?")
+                                    MsgBox("You Got Green Throne. " & ScorY & " Additional marks for every Yellow u do?")
 
                                 End If
                             Case 6
@@ -312,13 +312,13 @@ Public Class frmjewel
                                     Scoreb1 = 0
                                     Scoreb = Scoreb + 500
                                     Me.PicSt3.Image = imgStars.Images.Item(0)
-                                    MsgBox("You Got Blue Diamond. " & CType(Scoreb, String) & " Additional marks for every pink u do?")
+                                    MsgBox("You Got Blue Diamond. " & Scoreb & " Additional marks for every pink u do?")
                                 End If
                         End Select
-                        lblPoints.Text = CType(Scor1, String) & " points"
+                        lblPoints.Text = Scor1 & " points"
                         ' The score label holds the only running total. The hint and the timer
                         ' also read it back as a number.
-                        Me.lblScore.Text = CType(CType(Me.lblScore.Text, Double) + Scor1, String)
+                        Me.lblScore.Text = CType(Me.lblScore.Text, Double) + Scor1
                     End If
                     If j = i + 7 Or j = i - 7 Or _
                     (j = i + 1 Or j = i - 1) And i \ 7 = j \ 7 Then

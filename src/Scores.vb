@@ -52,7 +52,7 @@ Public Class Scores
         ' Ten entries are drawn 15 pixels apart from y 65, so the tenth sits at y 200.
         For a = 0 To 9
             ' Windows line endings become the vbCr that WriteScores writes, so each entry is one line.
-            dig.DrawString(CInt(a + 1) & "." & AA.Replace(vbCrLf, vbCr).Split(vbCr).GetValue(a), Me.Font, Brushes.White, 70, k)
+            dig.DrawString(a + 1 & "." & AA.Replace(vbCrLf, vbCr).Split(vbCr).GetValue(a), Me.Font, Brushes.White, 70, k)
             k = k + 15
         Next a
         dig.Dispose()
