@@ -41,7 +41,7 @@ Public Class frmjewel
     ''' </summary>
     Dim PiNo(41) As Long
     Dim PiNo1(41) As PictureBox
-    Dim j, M As Integer
+    Dim j As Integer
     ''' <summary>
     ''' The last cell number NewImg picked as the extra cell.
     ''' </summary>
@@ -84,7 +84,6 @@ Public Class frmjewel
     End Sub
 
     Private Sub picNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picNew.Click
-        Dim a As Boolean = True
         ' Load reshuffles the board, restarts Tt and sets the score label to 0. The bonus counters
         ' and badges below are not touched by Load, so they are reset here.
         frmjewel_Load(sender, e)
@@ -103,7 +102,7 @@ Public Class frmjewel
         gameEnd = 0
         ' Load has just set Nor to True, so this branch always runs and a new game always starts
         ' in normal mode.
-        If Nor = a Then
+        If Nor Then
             Call picNormal_Click(sender, e)
         End If
         Tt = Now
